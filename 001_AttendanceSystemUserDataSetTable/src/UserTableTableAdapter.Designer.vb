@@ -236,7 +236,7 @@ Public Class UserTableTableAdapter
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitConnection()
         Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-        Me._connection.ConnectionString = My.MySettings.Default.attendanceDBConnectionString
+        Me._connection.ConnectionString = Global.AttendanceSystem.My.MySettings.Default.attendanceDBConnectionString
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -5,9 +5,9 @@ Namespace My
     Friend Module MySettingsProperty
 
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
-        Friend ReadOnly Property Settings() As Global.My.MySettings
+        Friend ReadOnly Property Settings() As Global.AttendanceSystem.My.MySettings
             Get
-                Return Global.My.MySettings.Default
+                Return Global.AttendanceSystem.My.MySettings.Default
             End Get
         End Property
     End Module
