@@ -215,7 +215,7 @@ Public Class TdsServer
         reply.WriteToken(&HE3, envChange)
         Dim loginAck As New TokenWriter()
         loginAck.Write(New Byte() {1, &H74, 0, 0, 4})
-        loginAck.WriteBVarChar("Microsoft SQL Server")
+        loginAck.WriteBVarChar("SQL Server stand-in")
         loginAck.Write(New Byte() {16, 0, 0, 0})
         reply.WriteToken(&HAD, loginAck)
         envChange = New TokenWriter()
