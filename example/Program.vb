@@ -9,6 +9,9 @@ Module Program
         If args.Length = 6 Then
             users.UserTable.Rows.Add(Integer.Parse(args(0)), args(1), args(2), args(3), args(4), args(5))
             adapter.Update(users)
+        ElseIf args.Length > 0 Then
+            Console.Error.WriteLine("Arguments: USERID USERNAME PASSWORD USERTYPE FIRSTNAME LASTNAME")
+            Environment.Exit(1)
         End If
         For Each user As Global.System.Data.DataRow In users.UserTable.Rows
             Console.WriteLine(String.Join(" ", user("USERID"), user("USERNAME"), user("USERTYPE"), user("FIRSTNAME"), user("LASTNAME")))

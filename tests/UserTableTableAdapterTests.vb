@@ -33,7 +33,7 @@ Public Class UserTableTableAdapterTests
         Assert.Equal(2, users.UserTable.Rows.Count)
         Me.adapter.ClearBeforeFill = False
         Me.adapter.Fill(users.UserTable)
-        Assert.Equal(4, users.UserTable.Rows.Count)
+        Assert.Equal(2, users.UserTable.Rows.Count)
         Dim table As UserDataSet.UserTableDataTable = Me.adapter.GetData()
         Assert.Equal({1, 2}, table.Rows.Cast(Of DataRow)().Select(Function(row) CInt(row("USERID"))))
         Assert.Equal(5000, CStr(table.Rows(0)("PHOTO")).Length)
@@ -56,8 +56,10 @@ Public Class UserTableTableAdapterTests
         Assert.Equal(1, Me.adapter.Update(users.UserTable.Rows(1)))
         users.UserTable.Rows(1)("USERTYPE") = "admin"
         Assert.Equal(1, Me.adapter.Update(New DataRow() {users.UserTable.Rows(1)}))
+        users.UserTable.Rows(0)("LASTNAME") = "Roe"
+        Assert.Equal(1, Me.adapter.Update(CType(users.GetChanges(), UserDataSet).UserTable))
         Dim table As UserDataSet.UserTableDataTable = Me.adapter.GetData()
-        Assert.Equal({"1 Johnny admin", "3 Bo admin"}, table.Rows.Cast(Of DataRow)().Select(Function(row) String.Join(" ", row("USERID"), row("FIRSTNAME"), row("USERTYPE"))))
+        Assert.Equal({"1 Johnny Roe admin", "3 Bo Lee admin"}, table.Rows.Cast(Of DataRow)().Select(Function(row) String.Join(" ", row("USERID"), row("FIRSTNAME"), row("LASTNAME"), row("USERTYPE"))))
     End Sub
     
     <Fact>

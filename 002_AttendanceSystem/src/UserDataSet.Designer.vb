@@ -19,6 +19,12 @@ Public Class UserDataSet
         End Get
     End Property
     
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As UserDataSet = CType(MyBase.Clone,UserDataSet)
+        cln.tableUserTable = CType(cln.Tables("UserTable"),UserTableDataTable)
+        Return cln
+    End Function
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
@@ -31,6 +37,7 @@ Public Class UserDataSet
             For Each name As String In New String() {"USERNAME", "PASSWORD", "USERTYPE", "FIRSTNAME", "LASTNAME", "GENDER", "AGE", "BIRTHDATE", "PHOTO"}
                 MyBase.Columns.Add(name, GetType(String))
             Next
+            MyBase.PrimaryKey = New Global.System.Data.DataColumn() {MyBase.Columns("USERID")}
         End Sub
     End Class
 End Class

@@ -31,8 +31,9 @@ Public Class TdsServer
     Public Sub New(ByVal port As Integer, ByVal databaseFile As String, ByVal schemaFile As String)
         Me.databaseFile = Path.GetFullPath(databaseFile)
         If Not File.Exists(Me.databaseFile) Then
+            Dim schema As String = File.ReadAllText(schemaFile)
             Using connection As SqliteConnection = Me.OpenDatabase()
-                For Each statement As String In SplitStatements(File.ReadAllText(schemaFile))
+                For Each statement As String In SplitStatements(schema)
                     Using command As New SqliteCommand(statement, connection)
                         command.ExecuteNonQuery()
                     End Using
