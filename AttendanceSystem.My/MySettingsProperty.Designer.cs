@@ -10,8 +10,7 @@ namespace AttendanceSystem.My
         {
             get
             {
-                var instance = global::AttendanceSystem.My.MySettings.Default;
-                return instance;
+                return global::AttendanceSystem.My.MySettings.Default;
             }
         }
     }
