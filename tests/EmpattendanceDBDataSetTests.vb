@@ -1,5 +1,5 @@
 '''<summary>
-'''The typed DataSet of attendance records: rows in memory (J9) and serialization (J15).
+'''The typed DataSet of attendance records: rows in memory and serialization.
 '''</summary>
 Public Class EmpattendanceDBDataSetTests
     

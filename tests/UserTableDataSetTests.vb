@@ -1,5 +1,5 @@
 '''<summary>
-'''The typed DataSets whose table is UserTable: rows in memory (J6–J8, J10, J11) and serialization (J12–J14, J16, J17).
+'''The typed DataSets whose table is UserTable: rows in memory and serialization.
 '''</summary>
 Public Class UserTableDataSetTests
     

@@ -1,5 +1,5 @@
 '''<summary>
-'''The table adapter's jobs (J1–J5) against the SQL Server stand-in, started on a new database at the
+'''The table adapter's jobs against the SQL Server stand-in, started on a new database at the
 '''address of the connection-string setting.
 '''</summary>
 Public Class UserTableTableAdapterTests
